@@ -169,6 +169,7 @@ Partial Class Form2
         '
         'Coptic_dictionary_one_row_1_QueryDataGridView
         '
+        Me.Coptic_dictionary_one_row_1_QueryDataGridView.AllowUserToAddRows = False
         Me.Coptic_dictionary_one_row_1_QueryDataGridView.AutoGenerateColumns = False
         Me.Coptic_dictionary_one_row_1_QueryDataGridView.BackgroundColor = System.Drawing.Color.Bisque
         Me.Coptic_dictionary_one_row_1_QueryDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

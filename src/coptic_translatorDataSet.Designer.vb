@@ -4,6 +4,7 @@ Option Explicit On
 Partial Public Class coptic_translatorDataSet
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class Coptic_Adjectives_QueryDataTable
         Inherits Global.System.Data.TypedTableBase(Of Coptic_Adjectives_QueryRow)
         

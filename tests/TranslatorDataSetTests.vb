@@ -61,5 +61,13 @@ Public Class TranslatorDataSetTests
         Dim text As New System.IO.StringWriter()
         schemas(0).Write(text)
         Assert.Contains("name=""Coptic_x0020_prepositions_x0020_Query""", text.ToString())
+
+        ' XML serialization asks each table type for its schema through the same method.
+        Dim exported As New System.Xml.Serialization.XmlSchemas()
+        Dim mapping = New System.Xml.Serialization.XmlReflectionImporter().ImportTypeMapping(GetType(coptic_translatorDataSet.Coptic_Adjectives_QueryDataTable))
+        Call New System.Xml.Serialization.XmlSchemaExporter(exported).ExportTypeMapping(mapping)
+        Dim element As New System.IO.StringWriter()
+        exported(0).Write(element)
+        Assert.Contains("fixed=""Coptic_Adjectives_QueryDataTable"" name=""tableTypeName""", element.ToString())
     End Sub
 End Class

@@ -28,6 +28,22 @@ Public Class DictionaryWindowTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub StartFromAnotherFolderStillListsEveryEntry()
+        Dim folder = Environment.CurrentDirectory
+        Environment.CurrentDirectory = System.IO.Path.GetTempPath()
+        Try
+            Dim app As New Machine_Assisted_Translation_Ar.__Cpt.My.MyApplication()
+            app.GetType().GetMethod("OnCreateMainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(app, Nothing)
+            Using form = Machine_Assisted_Translation_Ar.__Cpt.My.MyProject.Forms.Form2
+                form.Show()
+                Assert.Equal(7, Meanings(form).Length)
+            End Using
+        Finally
+            Environment.CurrentDirectory = folder
+        End Try
+    End Sub
+
     <Theory>
     <InlineData(1, "ⲙⲱⲟⲩ", "ماء")>
     <InlineData(1, "ⲟⲩ", "")>
